@@ -1,0 +1,10 @@
+namespace ACTIVEVOICEPROJECTLib
+{
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// x and y are the click coordinates.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void _DirectSSEvents_ClickOutEventHandler([In] int x, [In] int y);
+}
