@@ -16,8 +16,107 @@ namespace ACTIVEVOICEPROJECTLib {
     [ClassInterface(ClassInterfaceType.None)]
     public class DirectSSClass : IDirectSS, DirectSS, _DirectSSEvents_Event {
         
+        [DispId(1)]
+        public virtual extern short debug {
+            [DispId(1)]
+            get;
+            [DispId(1)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(2)]
+        public virtual extern short Initialized {
+            [DispId(2)]
+            get;
+            [DispId(2)]
+            [param: In()]
+            set;
+        }
+        
         [DispId(6)]
         public virtual extern void Speak([MarshalAs(UnmanagedType.BStr)] string text);
+        
+        [DispId(7)]
+        public virtual extern int Pitch {
+            [DispId(7)]
+            get;
+            [DispId(7)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(8)]
+        public virtual extern int MaxPitch {
+            [DispId(8)]
+            get;
+            [DispId(8)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(9)]
+        public virtual extern int MinPitch {
+            [DispId(9)]
+            get;
+            [DispId(9)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(10)]
+        public virtual extern int Speed {
+            [DispId(10)]
+            get;
+            [DispId(10)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(11)]
+        public virtual extern int MaxSpeed {
+            [DispId(11)]
+            get;
+            [DispId(11)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(12)]
+        public virtual extern int MinSpeed {
+            [DispId(12)]
+            get;
+            [DispId(12)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(13)]
+        public virtual extern int VolumeRight {
+            [DispId(13)]
+            get;
+            [DispId(13)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(14)]
+        public virtual extern int MinVolumeRight {
+            [DispId(14)]
+            get;
+            [DispId(14)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(15)]
+        public virtual extern int MaxVolumeRight {
+            [DispId(15)]
+            get;
+            [DispId(15)]
+            [param: In()]
+            set;
+        }
         
         /// <summary>
         /// The index chooses an engine in the same numbering used by the per-index description
@@ -29,6 +128,12 @@ namespace ACTIVEVOICEPROJECTLib {
         [DispId(17)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string EngineID(int index);
+        
+        [DispId(18)]
+        public virtual extern int CountEngines {
+            [DispId(18)]
+            get;
+        }
         
         [DispId(19)]
         [return: MarshalAs(UnmanagedType.BStr)]
@@ -76,6 +181,30 @@ namespace ACTIVEVOICEPROJECTLib {
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string Dialect(int index);
         
+        [DispId(32)]
+        public virtual extern int RealTime {
+            [DispId(32)]
+            get;
+            [DispId(32)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(33)]
+        public virtual extern int MaxRealTime {
+            [DispId(33)]
+            get;
+        }
+        
+        [DispId(34)]
+        public virtual extern int MinRealTime {
+            [DispId(34)]
+            get;
+            [DispId(34)]
+            [param: In()]
+            set;
+        }
+        
         [DispId(35)]
         public virtual extern void AudioPause();
         
@@ -87,6 +216,15 @@ namespace ACTIVEVOICEPROJECTLib {
         
         [DispId(38)]
         public virtual extern void Inject([MarshalAs(UnmanagedType.BStr)] string value);
+        
+        [DispId(39)]
+        public virtual extern int Tagged {
+            [DispId(39)]
+            get;
+            [DispId(39)]
+            [param: In()]
+            set;
+        }
         
         [DispId(40)]
         [return: MarshalAs(UnmanagedType.BStr)]
@@ -128,6 +266,141 @@ namespace ACTIVEVOICEPROJECTLib {
         [DispId(48)]
         public virtual extern int FindEngine([MarshalAs(UnmanagedType.BStr)] string EngineID, [MarshalAs(UnmanagedType.BStr)] string MfgName, [MarshalAs(UnmanagedType.BStr)] string ProductName, [MarshalAs(UnmanagedType.BStr)] string ModeID, [MarshalAs(UnmanagedType.BStr)] string ModeName, int LanguageID, [MarshalAs(UnmanagedType.BStr)] string Dialect, [MarshalAs(UnmanagedType.BStr)] string Speaker, [MarshalAs(UnmanagedType.BStr)] string Style, int Gender, int Age, int Features, int Interfaces, int EngineFeatures, int RankEngineID, int RankMfgName, int RankProductName, int RankModeID, int RankModeName, int RankLanguage, int RankDialect, int RankSpeaker, int RankStyle, int RankGender, int RankAge, int RankFeatures, int RankInterfaces, int RankEngineFeatures);
         
+        [DispId(49)]
+        public virtual extern short MouthHeight {
+            [DispId(49)]
+            get;
+            [DispId(49)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(50)]
+        public virtual extern short MouthWidth {
+            [DispId(50)]
+            get;
+            [DispId(50)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(51)]
+        public virtual extern short MouthUpturn {
+            [DispId(51)]
+            get;
+            [DispId(51)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(52)]
+        public virtual extern short JawOpen {
+            [DispId(52)]
+            get;
+            [DispId(52)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(53)]
+        public virtual extern short TeethUpperVisible {
+            [DispId(53)]
+            get;
+            [DispId(53)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(54)]
+        public virtual extern short TeethLowerVisible {
+            [DispId(54)]
+            get;
+            [DispId(54)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(55)]
+        public virtual extern short TonguePosn {
+            [DispId(55)]
+            get;
+            [DispId(55)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(56)]
+        public virtual extern short LipTension {
+            [DispId(56)]
+            get;
+            [DispId(56)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(57)]
+        public virtual extern short CallBacksEnabled {
+            [DispId(57)]
+            get;
+            [DispId(57)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(58)]
+        public virtual extern short MouthEnabled {
+            [DispId(58)]
+            get;
+            [DispId(58)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(59)]
+        public virtual extern int LastError {
+            [DispId(59)]
+            get;
+            [DispId(59)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(60)]
+        public virtual extern short SuppressExceptions {
+            [DispId(60)]
+            get;
+            [DispId(60)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(61)]
+        public virtual extern short Speaking {
+            [DispId(61)]
+            get;
+            [DispId(61)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(62)]
+        public virtual extern int LastWordPosition {
+            [DispId(62)]
+            get;
+            [DispId(62)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(63)]
+        public virtual extern short LipType {
+            [DispId(63)]
+            get;
+            [DispId(63)]
+            [param: In()]
+            set;
+        }
+        
         /// <summary>
         /// Pronounce, PartOfSpeech and EngineInfo are passed by reference so the control can write
         /// the lookup results back into them.
@@ -138,6 +411,16 @@ namespace ACTIVEVOICEPROJECTLib {
         [DispId(65)]
         public virtual extern void InitAudioDestDirect(int direct);
         
+        [DispId(66)]
+        public virtual extern string Sayit {
+            [DispId(66)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [DispId(66)]
+            [param: MarshalAs(UnmanagedType.BStr), In()]
+            set;
+        }
+        
         /// <summary>
         /// Declared as a 32-bit int, so whatever identifies the destination object must fit in that
         /// width.
@@ -145,8 +428,74 @@ namespace ACTIVEVOICEPROJECTLib {
         [DispId(67)]
         public virtual extern void InitAudioDestObject(int @object);
         
+        [DispId(68)]
+        public virtual extern string FileName {
+            [DispId(68)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [DispId(68)]
+            [param: MarshalAs(UnmanagedType.BStr), In()]
+            set;
+        }
+        
+        [DispId(69)]
+        public virtual extern int CurrentMode {
+            [DispId(69)]
+            get;
+            [DispId(69)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(70)]
+        public virtual extern int hWnd {
+            [DispId(70)]
+            get;
+        }
+        
         [DispId(71)]
         public virtual extern int Find([MarshalAs(UnmanagedType.BStr)] string RankList);
+        
+        [DispId(72)]
+        public virtual extern int VolumeLeft {
+            [DispId(72)]
+            get;
+            [DispId(72)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(73)]
+        public virtual extern int MinVolumeLeft {
+            [DispId(73)]
+            get;
+            [DispId(73)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(74)]
+        public virtual extern int MaxVolumeLeft {
+            [DispId(74)]
+            get;
+            [DispId(74)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(75)]
+        public virtual extern int AudioDest {
+            [DispId(75)]
+            get;
+        }
+        
+        [SpecialName]
+        [DispId(76)]
+        public virtual extern int get_Attributes(int Attrib);
+        
+        [SpecialName]
+        [DispId(76)]
+        public virtual extern void set_Attributes(int Attrib, [In()] int pVal);
         
         [SpecialName]
         [DispId(77)]
@@ -199,5 +548,39 @@ namespace ACTIVEVOICEPROJECTLib {
         
         [DispId(83)]
         public virtual extern void ChangeSpelling(int lex, [MarshalAs(UnmanagedType.BStr)] string stringa, [MarshalAs(UnmanagedType.BStr)] string stringb);
+        
+        /// <summary>
+        /// The events of _DirectSSEvents_Event; the runtime hands each add and remove on to
+        /// _DirectSSEvents_EventProvider.
+        /// </summary>
+        public virtual extern event _DirectSSEvents_ClickInEventHandler ClickIn;
+        
+        public virtual extern event _DirectSSEvents_ClickOutEventHandler ClickOut;
+        
+        public virtual extern event _DirectSSEvents_AudioStartEventHandler AudioStart;
+        
+        public virtual extern event _DirectSSEvents_AudioStopEventHandler AudioStop;
+        
+        public virtual extern event _DirectSSEvents_AttribChangedEventHandler AttribChanged;
+        
+        public virtual extern event _DirectSSEvents_VisualEventHandler Visual;
+        
+        public virtual extern event _DirectSSEvents_WordPositionEventHandler WordPosition;
+        
+        public virtual extern event _DirectSSEvents_BookMarkEventHandler BookMark;
+        
+        public virtual extern event _DirectSSEvents_TextDataStartedEventHandler TextDataStarted;
+        
+        public virtual extern event _DirectSSEvents_TextDataDoneEventHandler TextDataDone;
+        
+        public virtual extern event _DirectSSEvents_ActiveVoiceStartupEventHandler ActiveVoiceStartup;
+        
+        public virtual extern event _DirectSSEvents_DebuggingEventHandler Debugging;
+        
+        public virtual extern event _DirectSSEvents_ErrorEventHandler Error;
+        
+        public virtual extern event _DirectSSEvents_warningEventHandler warning;
+        
+        public virtual extern event _DirectSSEvents_VisualFutureEventHandler VisualFuture;
     }
 }
