@@ -25,6 +25,11 @@ namespace Stubs.ActiveVoice
         private const int WavHeader = 44;
 
         /// <summary>
+        /// The per-index queries that FindEngine and Find match engines by, in FindEngine's order.
+        /// </summary>
+        private static readonly string[] Criteria = { "EngineID", "MfgName", "ProductName", "ModeID", "ModeName", "LanguageID", "Dialect", "Speaker", "Style", "Gender", "Age", "Features", "Interfaces", "EngineFeatures" };
+
+        /// <summary>
         /// One line of `espeak-ng --voices`: Pty, Language, Age/Gender, VoiceName, File.
         /// </summary>
         private readonly List<string[]> engines = new List<string[]>();
@@ -412,9 +417,8 @@ namespace Stubs.ActiveVoice
         /// </summary>
         public int FindEngine(string EngineID, string MfgName, string ProductName, string ModeID, string ModeName, int LanguageID, string Dialect, string Speaker, string Style, int Gender, int Age, int Features, int Interfaces, int EngineFeatures, int RankEngineID, int RankMfgName, int RankProductName, int RankModeID, int RankModeName, int RankLanguage, int RankDialect, int RankSpeaker, int RankStyle, int RankGender, int RankAge, int RankFeatures, int RankInterfaces, int RankEngineFeatures)
         {
-            string[] names = { "EngineID", "MfgName", "ProductName", "ModeID", "ModeName", "LanguageID", "Dialect", "Speaker", "Style", "Gender", "Age", "Features", "Interfaces", "EngineFeatures" };
             object[] values = { EngineID, MfgName, ProductName, ModeID, ModeName, LanguageID, Dialect, Speaker, Style, Gender, Age, Features, Interfaces, EngineFeatures };
-            return this.BestMatch(names.Zip(values, (name, value) => new[] { name, Convert.ToString(value) }).Where(c => c[1] != "" && c[1] != "0"));
+            return this.BestMatch(Criteria.Zip(values, (name, value) => new[] { name, Convert.ToString(value) }).Where(c => c[1] != "" && c[1] != "0"));
         }
 
         public void GetPronunciation(int charset, string text, int Sense, ref string Pronounce, ref int PartOfSpeech, ref string EngineInfo)
@@ -547,11 +551,12 @@ namespace Stubs.ActiveVoice
 
         private int BestMatch(IEnumerable<string[]> criteria)
         {
+            string[][] given = criteria.ToArray();
             int best = 0;
             int most = -1;
             for (int i = 1; i <= this.engines.Count; i++)
             {
-                int matches = criteria.Count(c => string.Equals(this.Query(i, c[0]), c[1], StringComparison.OrdinalIgnoreCase));
+                int matches = given.Count(c => string.Equals(this.Query(i, c[0]), c[1], StringComparison.OrdinalIgnoreCase));
                 if (matches > most)
                 {
                     best = i;
@@ -563,8 +568,8 @@ namespace Stubs.ActiveVoice
 
         private string Query(int index, string name)
         {
-            System.Reflection.MethodInfo query = typeof(IDirectSS).GetMethod(name.Trim(), new[] { typeof(int) });
-            return query == null ? null : Convert.ToString(query.Invoke(this, new object[] { index }));
+            string query = Criteria.FirstOrDefault(c => string.Equals(c, name.Trim(), StringComparison.OrdinalIgnoreCase));
+            return query == null ? null : Convert.ToString(typeof(IDirectSS).GetMethod(query).Invoke(this, new object[] { index }));
         }
 
         private void ShowDialogWindow(string title)
