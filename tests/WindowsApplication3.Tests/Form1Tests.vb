@@ -1,6 +1,3 @@
-Imports System.IO
-Imports WindowsApplication3
-
 ''' <summary>
 ''' Form1 as the program creates it, shown under Xvfb; speech goes to a WAV file.
 ''' </summary>
