@@ -224,7 +224,8 @@ namespace Stubs.ActiveVoice
             }
             string args = "--stdout -v " + this.EngineID(this.current) + " -s " + this.speed + " -p " + this.pitch + " -a " + ((this.volumeLeft + this.volumeRight) / 2);
             byte[] wav = this.Run(args, spoken);
-            if (wav == null)
+            // For an empty text espeak-ng writes no WAV at all: there is nothing to speak.
+            if (wav == null || wav.Length < WavHeader)
             {
                 return;
             }
