@@ -21,7 +21,7 @@ Public Class Form1Tests
         File.Delete(wav)
         form.TextBox1.Text = texto
         form.Button1.PerformClick()
-        Return CInt(New FileInfo(wav).Length)
+        Return If(File.Exists(wav), CInt(New FileInfo(wav).Length), 0)
     End Function
 
     ' Mueve la barra como lo haria el usuario: nuevo valor y evento Scroll
@@ -73,6 +73,8 @@ Public Class Form1Tests
         Dim largo = Hablar("hola mundo")
         Assert.True(largo > corto + 1000)
         Assert.Equal(5, form.AxDirectSS1.LastWordPosition)
+        Assert.Equal(0, Hablar(""))
+        Assert.True(Hablar("hola") > 1000)
     End Sub
 
     <Fact>
@@ -102,6 +104,8 @@ Public Class Form1Tests
         Dim archivo = Path.GetTempFileName()
         Try
             File.WriteAllText(archivo, "texto del archivo")
+            ' El dialogo recuerda la ultima carpeta, que puede no existir ya: empieza en la del archivo
+            form.OpenFileDialog1.InitialDirectory = Path.GetDirectoryName(archivo)
             Abrir(archivo)
             Assert.Equal(archivo, fName)
             Assert.Equal("texto del archivo", form.TextBox1.Text)
