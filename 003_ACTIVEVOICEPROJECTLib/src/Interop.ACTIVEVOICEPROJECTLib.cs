@@ -293,8 +293,9 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_VisualFuture(_DirectSSEvents_VisualFutureEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                // i is the count before removal; the check further down relies on that.
-                int i = this.m_aEventSinkHelpers.Count;
+                // i is the count before removal, 0 while no sink is listed (the list is null); the
+                // check further down relies on that.
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 // The do/while body would index past the end of an empty list, so it only runs
                 // when there is at least one entry.
@@ -357,7 +358,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_warning(_DirectSSEvents_warningEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -410,7 +411,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_Error(_DirectSSEvents_ErrorEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -462,7 +463,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_Debugging(_DirectSSEvents_DebuggingEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -514,7 +515,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_ActiveVoiceStartup(_DirectSSEvents_ActiveVoiceStartupEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -566,7 +567,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_TextDataDone(_DirectSSEvents_TextDataDoneEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -618,7 +619,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_TextDataStarted(_DirectSSEvents_TextDataStartedEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -670,7 +671,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_BookMark(_DirectSSEvents_BookMarkEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -722,7 +723,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_WordPosition(_DirectSSEvents_WordPositionEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -774,7 +775,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_Visual(_DirectSSEvents_VisualEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -826,7 +827,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_AttribChanged(_DirectSSEvents_AttribChangedEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -878,7 +879,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_AudioStop(_DirectSSEvents_AudioStopEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -930,7 +931,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_AudioStart(_DirectSSEvents_AudioStartEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -982,7 +983,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_ClickOut(_DirectSSEvents_ClickOutEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {
@@ -1034,7 +1035,7 @@ namespace ACTIVEVOICEPROJECTLib {
         public void remove_ClickIn(_DirectSSEvents_ClickInEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int i = this.m_aEventSinkHelpers.Count;
+                int i = ((this.m_aEventSinkHelpers != null) ? this.m_aEventSinkHelpers.Count : 0);
                 int j = 0;
                 if ((0 < i)) {
                     do  {

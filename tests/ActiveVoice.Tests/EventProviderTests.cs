@@ -53,6 +53,7 @@ namespace ActiveVoice.Tests
         [Fact]
         public void I2_RemovingTheLastResetsAndDisposeUnadvisesAll()
         {
+            events.AttribChanged -= First;
             events.AttribChanged += First;
             events.AttribChanged -= First;
             control.Speed = 100;
@@ -64,6 +65,7 @@ namespace ActiveVoice.Tests
             Assert.Equal(new[] { 1, 1 }, new[] { first, second });
 
             provider.Dispose();
+            events.AttribChanged -= Second;
             control.Speed = 102;
             Assert.Equal(new[] { 1, 1 }, new[] { first, second });
         }
