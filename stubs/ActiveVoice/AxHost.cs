@@ -1,6 +1,7 @@
 // Stand-in for System.Windows.Forms.AxHost, the Windows Forms host of an ActiveX control.
-// Mono's AxHost cannot create its handle or a connection point cookie off Windows, so the 002
-// library compiles this class in its place when it is not built on Windows (CS0436 silenced there).
+// Mono's AxHost cannot create its handle or a connection point cookie off Windows, so the
+// AxACTIVEVOICEPROJECTLib library compiles this class in its place when it is not built on Windows
+// (CS0436 silenced there).
 // There is no COM here: the "ActiveX control" is the class of this assembly whose Guid is the
 // clsid, created as a plain object. It holds only the members that AxDirectSS uses.
 namespace System.Windows.Forms
