@@ -37,7 +37,7 @@ namespace ActiveVoice.Tests
         }
 
         [Fact]
-        public void I2_EachAddAdvisesASinkAndRemoveDetachesTheFirstMatchOnly()
+        public void EachAddAdvisesASinkAndRemoveDetachesTheFirstMatchOnly()
         {
             events.AttribChanged += First;
             events.AttribChanged += Second;
@@ -51,7 +51,7 @@ namespace ActiveVoice.Tests
         }
 
         [Fact]
-        public void I2_RemovingTheLastResetsAndDisposeUnadvisesAll()
+        public void RemovingTheLastResetsAndDisposeUnadvisesAll()
         {
             events.AttribChanged -= First;
             events.AttribChanged += First;

@@ -54,7 +54,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub P1_AlCargarLlenaLosMotoresYLasBarras()
+    Public Sub AlCargarLlenaLosMotoresYLasBarras()
         Dim ax = form.AxDirectSS1
         Assert.Equal(ax.CountEngines, nengines)
         Assert.Equal(nengines, form.ComboBox1.Items.Count)
@@ -68,7 +68,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub P2_HablarDiceElTextoEscrito()
+    Public Sub HablarDiceElTextoEscrito()
         Dim corto = Hablar("hola")
         Dim largo = Hablar("hola mundo")
         Assert.True(largo > corto + 1000)
@@ -78,7 +78,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub P3_LasBarrasCambianVelocidadYTono()
+    Public Sub LasBarrasCambianVelocidadYTono()
         Dim normal = Hablar("uno dos tres")
         Mover(form.TrackBar1, 100)
         Assert.Equal(100, velocidad)
@@ -90,7 +90,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub P4_ElegirUnMotorLoSelecciona()
+    Public Sub ElegirUnMotorLoSelecciona()
         form.AxDirectSS1.Speed = 300
         form.ComboBox1.SelectedIndex = 2
         Assert.Equal(3, engineActual)
@@ -100,7 +100,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub P5_AbrirCargaElArchivoYCancelarNoCambiaNada()
+    Public Sub AbrirCargaElArchivoYCancelarNoCambiaNada()
         Dim archivo = Path.GetTempFileName()
         Try
             File.WriteAllText(archivo, "texto del archivo")
