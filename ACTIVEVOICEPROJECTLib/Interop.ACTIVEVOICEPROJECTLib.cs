@@ -250,7 +250,7 @@ namespace ACTIVEVOICEPROJECTLib {
             // A failing HRESULT comes back as an exception here. The caller's finally block still
             // releases the lock, and m_ConnectionPoint stays null.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp2, out tmp);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tmp));
+            this.m_ConnectionPoint = tmp;
             // The list is replaced only after the connection point lookup succeeds.
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
